@@ -51,7 +51,7 @@ Partial Class Print
         '
         'PageSetupDialog1
         '
-        Me.PageSetupDialog1.Document = Me.PrintDocument1
+        Me.PageSetupDialog1.Document = Me.PrintDocument2
         '
         'Panel1
         '

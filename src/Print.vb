@@ -14,8 +14,6 @@ Public Class Print
         'connects print document via events, and sets preview dialog box preview to 
         'printing document (below)
         AddHandler PrintDocument2.PrintPage, AddressOf printDocument2_PrintPage
-        ' The preview draws PrintDocument2, while PageSetupDialog1 edits PrintDocument1, so page
-        ' setup choices do not change this preview.
         PrintPreviewDialog1.Document = PrintDocument2
 
     End Sub
