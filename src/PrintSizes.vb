@@ -11,7 +11,7 @@ Public Class PrintSizes
         ' InvalidPrinterException.
         Dim prntArea As String = (PrintDocument1.DefaultPageSettings.PrintableArea.ToString)
         Dim PageLandscape As Boolean = (PrintDocument1.DefaultPageSettings.Landscape)
-        Dim paperSize As String = ("" & vbCrLf & PrintDocument1.DefaultPageSettings.PaperSize.ToString)
+        Dim paperSize As String = (PrintDocument1.DefaultPageSettings.PaperSize.ToString)
         Dim bounds As String = PrintDocument1.DefaultPageSettings.Bounds.ToString
         ' Color is a Boolean and the hard margins are Singles. They are converted to String
         ' implicitly, which needs Option Strict Off.
@@ -28,9 +28,8 @@ Public Class PrintSizes
 
         ' Items are appended, so each click adds another full block below the previous one.
         ListBox1.Items.Add("")
-        ' vbCrLf stays inside one item, and each Add is still a single list entry.
-        ListBox1.Items.Add("PrintableArea  " & vbCrLf & prntArea)
-        ListBox1.Items.Add("Landscape " & vbCrLf & PageLandscape)
+        ListBox1.Items.Add("PrintableArea  " & prntArea)
+        ListBox1.Items.Add("Landscape " & PageLandscape)
         ListBox1.Items.Add("PaperSize " & paperSize)
         ListBox1.Items.Add("Print Color " & PrintColor)
         ListBox1.Items.Add("Hard Margin x " & hardMarginX)
