@@ -24,12 +24,15 @@ Public Class Print
         'create new document
         Dim prtDocOne As New PrintDocument()
         'load image to bitmap
+        If Not IO.File.Exists("C:\temp.png") Then Return
         Dim imageToPrint As New Bitmap("C:\temp.png")
         'create a graphics object on screen using panel
         Dim screenGraphics = PrintPreviewControl1.CreateGraphics
         ' This draws directly on the control, so the image is lost whenever the preview control
         ' repaints.
         screenGraphics.DrawImage(imageToPrint, 10, 10) 'draw the image on screen
+        screenGraphics.Dispose()
+        imageToPrint.Dispose()
 
     End Sub
 
@@ -70,9 +73,16 @@ Public Class Print
         ' PrintableArea and e.Graphics here both use hundredths of an inch. A printable width of
         ' 800 draws a box 750 wide.
         e.Graphics.DrawRectangle(drawPen2, pageOffsetX, pageOffsetY, pageWidth - 50, pageHeight - 25)
+        drawBrush.Dispose()
+        drawPen.Dispose()
+        drawPen2.Dispose()
 
-        ' The bitmap is loaded again from the fixed path on every page. A missing file makes the
-        ' constructor throw.
+        ' The bitmap is loaded again from the fixed path on every page. Without the file the page
+        ' has no image and no image info.
+        If Not IO.File.Exists("C:\temp.png") Then
+            drawFont.Dispose()
+            Return
+        End If
         Dim imageToPrint As New Bitmap("C:\temp.png")
 
         ' get height and width of the image
@@ -91,6 +101,8 @@ Public Class Print
 
         Dim imageInfo As String = ("Image Width = " & imageWidth.ToString & "   Image Height = " & imageHeight.ToString)
         e.Graphics.DrawString(imageInfo, drawFont, Brushes.Blue, 50, 110) 'draw image info on page
+        drawFont.Dispose()
+        imageToPrint.Dispose()
 
 
     End Sub

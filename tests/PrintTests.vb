@@ -53,6 +53,16 @@ Public Class PrintTests
     End Sub
 
     <Fact>
+    Public Sub WithoutTheImageFileLoadImageAndThePreviewStillWork()
+        IO.File.Delete("C:\temp.png")
+        Using form As New Print()
+            form.Show()
+            form.Button1.PerformClick()
+            Assert.Equal(Color.Black.ToArgb(), CType(PreviewPage(form).Image, Bitmap).GetPixel(200, 150).ToArgb())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub PageSetupPaperSizeReachesThePreviewPage()
         WriteImage()
         Using form As New Print()
