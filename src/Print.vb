@@ -53,7 +53,7 @@ Public Class Print
         Dim pageWidth As Single = PrintDocument2.DefaultPageSettings.PrintableArea.Width   'x max
         Dim pageHeight As Single = PrintDocument2.DefaultPageSettings.PrintableArea.Height ' y max 
 
-        Dim drawFont As New System.Drawing.Font("Vanada", 12) 'define font
+        Dim drawFont As New System.Drawing.Font("Verdana", 12) 'define font
 
         'create brush for filling shapes; pen for drawing borders
         Dim drawBrush As New SolidBrush(System.Drawing.Color.Black)
