@@ -23,7 +23,7 @@ Partial Class PrintSizes
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.ListBox1 = New System.Windows.Forms.ListBox()
-        Me.btbGetPrintNfo = New System.Windows.Forms.Button()
+        Me.btnGetPrintNfo = New System.Windows.Forms.Button()
         Me.PrintDocument1 = New System.Drawing.Printing.PrintDocument()
         Me.SuspendLayout()
         '
@@ -40,14 +40,14 @@ Partial Class PrintSizes
         Me.ListBox1.Size = New System.Drawing.Size(713, 500)
         Me.ListBox1.TabIndex = 0
         '
-        'btbGetPrintNfo
+        'btnGetPrintNfo
         '
-        Me.btbGetPrintNfo.Location = New System.Drawing.Point(13, 13)
-        Me.btbGetPrintNfo.Name = "btbGetPrintNfo"
-        Me.btbGetPrintNfo.Size = New System.Drawing.Size(75, 23)
-        Me.btbGetPrintNfo.TabIndex = 1
-        Me.btbGetPrintNfo.Text = "Get Nfo"
-        Me.btbGetPrintNfo.UseVisualStyleBackColor = True
+        Me.btnGetPrintNfo.Location = New System.Drawing.Point(13, 13)
+        Me.btnGetPrintNfo.Name = "btnGetPrintNfo"
+        Me.btnGetPrintNfo.Size = New System.Drawing.Size(75, 23)
+        Me.btnGetPrintNfo.TabIndex = 1
+        Me.btnGetPrintNfo.Text = "Get Nfo"
+        Me.btnGetPrintNfo.UseVisualStyleBackColor = True
         '
         'PrintDocument1
         '
@@ -57,7 +57,7 @@ Partial Class PrintSizes
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(737, 571)
-        Me.Controls.Add(Me.btbGetPrintNfo)
+        Me.Controls.Add(Me.btnGetPrintNfo)
         Me.Controls.Add(Me.ListBox1)
         Me.Name = "PrintSizes"
         Me.Text = "PrintSizes"
@@ -65,6 +65,6 @@ Partial Class PrintSizes
 
     End Sub
     Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
-    Friend WithEvents btbGetPrintNfo As System.Windows.Forms.Button
+    Friend WithEvents btnGetPrintNfo As System.Windows.Forms.Button
     Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
 End Class

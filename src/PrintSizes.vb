@@ -5,7 +5,7 @@ Imports System.Windows.Forms
 
 Public Class PrintSizes
 
-    Private Sub btbGetPrintNfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btbGetPrintNfo.Click
+    Private Sub btnGetPrintNfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetPrintNfo.Click
 
         ' All values come from the default printer. With no valid printer, these reads may throw
         ' InvalidPrinterException.

@@ -4,8 +4,8 @@ Public Class PrintSizesTests
     Public Sub GetNfoAppendsTheDefaultPageSettingsOnEachClick()
         Using form As New PrintSizes()
             form.Show()
-            form.btbGetPrintNfo.PerformClick()
-            form.btbGetPrintNfo.PerformClick()
+            form.btnGetPrintNfo.PerformClick()
+            form.btnGetPrintNfo.PerformClick()
             Dim items = form.ListBox1.Items.Cast(Of String)().ToList()
             Dim settings = form.PrintDocument1.DefaultPageSettings
 
