@@ -21,8 +21,6 @@ Public Class Print
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         'load image button
 
-        'create new document
-        Dim prtDocOne As New PrintDocument()
         'load image to bitmap
         If Not IO.File.Exists("C:\temp.png") Then Return
         Dim imageToPrint As New Bitmap("C:\temp.png")
